@@ -12,11 +12,12 @@ Module Startup
 
     <STAThread()> _
     Sub main()
-        ' Update paints the splash before Sleep blocks this thread, since no message loop runs
-        ' yet. The splash stays up three seconds.
+        ' Update and DoEvents paint the splash before Sleep blocks this thread, since no message
+        ' loop runs yet. The splash stays up three seconds.
         Dim splashForm As New Splash
         splashForm.Show()
         splashForm.Update()
+        Application.DoEvents()
         System.Threading.Thread.Sleep(3000)
         splashForm.Opacity = 0.9
         splashForm.Close()
