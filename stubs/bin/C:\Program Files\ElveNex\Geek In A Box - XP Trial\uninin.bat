@@ -1,0 +1,1 @@
+C:/Program Files/ElveNex/Geek In A Box - XP Trial/uninin.bat
