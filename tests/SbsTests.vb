@@ -1,0 +1,142 @@
+Imports System.IO
+Imports System.Threading
+Imports Microsoft.Win32
+
+''' <summary>
+''' Starts sbs through its own entry point on an STA thread, against a fresh copy of the stub registry,
+''' and drives the windows it opens. Tests in one class run one at a time.
+''' </summary>
+Public Class SbsTests
+
+    Shared ReadOnly StubLog As String = Path.GetTempFileName()
+
+    Shared Sub New()
+        Dim registry As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        My.Computer.FileSystem.CopyDirectory(Folder("registry"), registry)
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", registry)
+        Environment.SetEnvironmentVariable("PATH", Folder("bin") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("STUB_LOG", StubLog)
+    End Sub
+
+    Private Shared Function Sbt() As RegistryKey
+        Return Registry.LocalMachine.CreateSubKey("Software\sbt")
+    End Function
+
+    ''' <summary>
+    ''' Runs Startup's Sub main as the program starts it, takes the given steps while it runs, then ends
+    ''' its message loop and waits for it to return.
+    ''' </summary>
+    Private Shared Sub Launch(ByVal arch As String, ByVal count As String, ByVal steps As Action)
+        ' Mono keeps one key object per path as written, so the key is named as Splash names it.
+        Registry.LocalMachine.CreateSubKey("SYSTEM\\CurrentControlSet\\Control\\Session Manager\\Environment").SetValue("PROCESSOR_ARCHITECTURE", arch)
+        If count Is Nothing Then Sbt().DeleteValue("timesrun", False) Else Sbt().SetValue("timesrun", count)
+        ' Startup counts its launches in a module field that a new process starts at zero.
+        GetType(sbs.Form1).Assembly.GetType("sbs.Startup").GetField("intBtnClkCount", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, 0)
+        Dim failure As Exception = Nothing
+        Dim main As New Thread(Sub()
+                                   Try
+                                       GetType(sbs.Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   End Try
+                               End Sub)
+        main.SetApartmentState(ApartmentState.STA)
+        main.Start()
+        Try
+            steps()
+        Finally
+            For i As Integer = 1 To 300
+                If main.Join(100) Then Exit For
+                Dim live As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.IsHandleCreated)
+                If live IsNot Nothing Then live.BeginInvoke(Sub() Application.Exit())
+            Next
+        End Try
+        Assert.False(main.IsAlive, "main did not return")
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
+    ''' <summary>Waits for a visible window whose class has the given name.</summary>
+    Private Shared Function WaitFor(ByVal name As String) As Form
+        For i As Integer = 1 To 200
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                If f.GetType().Name = name AndAlso f.Visible Then Return f
+            Next
+            Thread.Sleep(50)
+        Next
+        Throw New TimeoutException("no visible " & name)
+    End Function
+
+    Private Shared Function Text(ByVal form As Form, ByVal control As String) As String
+        Return form.Controls.Find(control, True)(0).Text
+    End Function
+
+    Private Shared Sub Click(ByVal form As Form, Optional ByVal button As String = "Button1")
+        form.Invoke(Sub() CType(form.Controls.Find(button, True)(0), Button).PerformClick())
+    End Sub
+
+    Private Shared Sub CheckLaunch(ByVal count As String, ByVal uses As String, ByVal window As String, ByVal stored As String)
+        Launch("x86", count, Sub()
+                                 Assert.Equal(uses, Text(WaitFor("Splash"), "Label3"))
+                                 WaitFor(window)
+                                 Assert.Equal(stored, Sbt().GetValue("timesrun"))
+                             End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(Nothing, "You have 30 uses left!", "Form1", "2")>
+    <InlineData("5", "You have 26 uses left!", "Form1", "6")>
+    Public Sub LaunchDuringTrialCountsAndOpensMainWindow(ByVal count As String, ByVal uses As String, ByVal window As String, ByVal stored As String)
+        CheckLaunch(count, uses, window, stored)
+    End Sub
+
+    <Theory>
+    <InlineData("30", "You have 1 use left!", "Form1", "31")>
+    <InlineData("31", "Trial period has expired", "order", "31")>
+    Public Sub TrialExpiresAfterThirtyLaunches(ByVal count As String, ByVal uses As String, ByVal window As String, ByVal stored As String)
+        CheckLaunch(count, uses, window, stored)
+    End Sub
+
+    <Fact>
+    Public Sub SplashRefuses64BitAndLeavesOtherArchitecturesBlank()
+        Launch("amd64", "5", Sub()
+                                 Dim box As Form = WaitFor("MessageBoxForm")
+                                 Assert.Contains("Software is only runs on 32bit systems.", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Select(Function(f) TryCast(f.GetValue(box), String)))
+                                 Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is sbs.Splash AndAlso f.Visible)
+                                 box.Invoke(Sub() box.Close())
+                             End Sub)
+        Launch("AMD64", "5", Sub() Assert.Equal("", Text(WaitFor("Splash"), "Label3")))
+    End Sub
+
+    <Fact>
+    Public Sub TurnOffAsksAndRunsShutdown()
+        Launch("x86", Nothing, Sub()
+                                   Dim mainForm As Form = WaitFor("Form1")
+                                   Click(mainForm)
+                                   Dim turnoff As Form = WaitFor("Turnoff")
+                                   Assert.False(mainForm.Visible)
+
+                                   Click(turnoff)
+                                   Assert.Contains("shutdown stand-in: -s -t 0", Reported(StubLog, "shutdown stand-in: -s -t 0"))
+
+                                   Click(turnoff, "Button2")
+                                   Assert.NotSame(mainForm, WaitFor("Form1"))
+                                   Assert.False(turnoff.Visible)
+                               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationLeadsToUserAgreementAndBack()
+        Launch("x86", "31", Sub()
+                                Dim order As Form = WaitFor("order")
+                                Click(order)
+                                Dim serial As Form = WaitFor("Serial")
+                                Assert.False(order.Visible)
+                                Click(serial)
+                                Dim useagree As Form = WaitFor("useagree")
+                                Assert.False(serial.Visible)
+                                Click(useagree)
+                                Assert.NotSame(serial, WaitFor("Serial"))
+                                Assert.False(useagree.Visible)
+                            End Sub)
+    End Sub
+End Class
