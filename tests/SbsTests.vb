@@ -98,14 +98,36 @@ Public Class SbsTests
 
     <Fact>
     Public Sub SplashRefuses64BitAndLeavesOtherArchitecturesBlank()
-        Launch("amd64", "5", Sub()
-                                 Dim box As Form = WaitFor("MessageBoxForm")
-                                 Assert.Contains("Software is only runs on 32bit systems.", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Select(Function(f) TryCast(f.GetValue(box), String)))
-                                 Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is sbs.Splash AndAlso f.Visible)
-                                 box.Invoke(Sub() box.Close())
-                             End Sub)
-        Launch("AMD64", "5", Sub() Assert.Equal("", Text(WaitFor("Splash"), "Label3")))
+        ' A 64-bit system ends the whole process, so sbs runs apart from the tests, in its own registry
+        ' store holding the value as Windows writes it.
+        Dim store As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim environment As String = Path.Combine(store, "LocalMachine", "system", "currentcontrolset", "control", "session manager", "environment")
+        Directory.CreateDirectory(environment)
+        File.WriteAllText(Path.Combine(environment, "values.xml"), "<values><value name=""PROCESSOR_ARCHITECTURE"" type=""string"">AMD64</value></values>")
+        Dim start As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sbs.exe"))
+        start.UseShellExecute = False
+        start.EnvironmentVariables("MONO_REGISTRY_PATH") = store
+        Dim sbs As Process = Process.Start(start)
+        Try
+            Assert.Equal(0, Xdotool("search --sync --onlyvisible --name ^OK$"))
+            Assert.Equal(1, Xdotool("search --onlyvisible --name ""^Start Button Shortcuts $"""))
+            Assert.Equal(0, Xdotool("search --onlyvisible --name ^OK$ mousemove --window %1 5 5 click 1"))
+            Assert.True(sbs.WaitForExit(10000), "sbs went on after the 64-bit message")
+            Assert.False(Directory.Exists(Path.Combine(store, "LocalMachine", "software")), "a launch was counted")
+        Finally
+            If Not sbs.HasExited Then sbs.Kill()
+        End Try
+        Launch("IA64", "5", Sub() Assert.Equal("", Text(WaitFor("Splash"), "Label3")))
     End Sub
+
+    ''' <summary>Runs xdotool on the tests' display; returns its exit code, or -1 after 30 seconds.</summary>
+    Private Shared Function Xdotool(ByVal arguments As String) As Integer
+        Dim start As New ProcessStartInfo("xdotool", arguments)
+        start.UseShellExecute = False
+        Dim tool As Process = Process.Start(start)
+        If Not tool.WaitForExit(30000) Then tool.Kill() : Return -1
+        Return tool.ExitCode
+    End Function
 
     <Fact>
     Public Sub TurnOffAsksAndRunsShutdown()

@@ -13,8 +13,8 @@ Public Class Splash
     End Sub
 
     ''' <summary>
-    ''' Only the two architecture strings listed are handled. Any other value skips both cases and
-    ''' leaves Label3 blank on a visible splash.
+    ''' Only the two architecture strings listed are handled, in upper or lower case. Any other
+    ''' value skips both cases and leaves Label3 blank on a visible splash.
     ''' </summary>
     Private Sub Splash_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim infa86 As RegistryKey = Registry.LocalMachine
@@ -22,13 +22,15 @@ Public Class Splash
         Dim ver As Object = infa86.GetValue("PROCESSOR_ARCHITECTURE")
         Dim amd As String = "amd64"
         Dim x86 As String = "x86"
-        Select Case ver
+        Select Case LCase(ver)
             Case amd
                 ' Hiding first keeps the splash from showing behind the message box.
-                ' Application.Exit then closes every open form.
+                ' Application.Exit then closes every open form, and End stops main before it
+                ' opens a window.
                 Me.Hide()
                 MessageBox.Show("Software is only runs on 32bit systems.")
                 Application.Exit()
+                End
             Case x86
                 ' Each Dim stores its number as a string, so the counter value n read below shows
                 ' 31 - n uses left. For example, "5" shows 26 and "31" shows that the trial has
