@@ -28,7 +28,7 @@ Public Class SbsTests
     ''' </summary>
     Private Shared Sub Launch(ByVal arch As String, ByVal count As String, ByVal steps As Action)
         ' Mono keeps one key object per path as written, so the key is named as Splash names it.
-        Registry.LocalMachine.CreateSubKey("SYSTEM\\CurrentControlSet\\Control\\Session Manager\\Environment").SetValue("PROCESSOR_ARCHITECTURE", arch)
+        Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Environment").SetValue("PROCESSOR_ARCHITECTURE", arch)
         If count Is Nothing Then Sbt().DeleteValue("timesrun", False) Else Sbt().SetValue("timesrun", count)
         ' Startup counts its launches in a module field that a new process starts at zero.
         GetType(sbs.Form1).Assembly.GetType("sbs.Startup").GetField("intBtnClkCount", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, 0)
