@@ -17,9 +17,8 @@ Public Class Splash
     ''' value skips both cases and leaves Label3 blank on a visible splash.
     ''' </summary>
     Private Sub Splash_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim infa86 As RegistryKey = Registry.LocalMachine
-        infa86 = infa86.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Environment")
-        Dim ver As Object = infa86.GetValue("PROCESSOR_ARCHITECTURE")
+        Dim environmentKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Environment")
+        Dim ver As Object = environmentKey.GetValue("PROCESSOR_ARCHITECTURE")
         Dim amd As String = "amd64"
         Dim x86 As String = "x86"
         Select Case LCase(ver)
