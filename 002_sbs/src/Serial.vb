@@ -1,8 +1,8 @@
 Public Class Serial
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim fms As New useagree
-        fms.Show()
+        Dim useagreeForm As New useagree
+        useagreeForm.Show()
         Me.Hide()
     End Sub
 End Class

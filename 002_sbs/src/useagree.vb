@@ -9,8 +9,8 @@ Public Class useagree
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim fms As New Serial
-        fms.Show()
+        Dim serialForm As New Serial
+        serialForm.Show()
         ' Hidden rather than closed, so this form is not disposed.
         Me.Hide()
     End Sub
