@@ -66,8 +66,14 @@ Public Class SbsTests
         Throw New TimeoutException("no visible " & name)
     End Function
 
-    Private Shared Function Text(ByVal form As Form, ByVal control As String) As String
-        Return form.Controls.Find(control, True)(0).Text
+    ''' <summary>
+    ''' Returns what the splash's Label3 shows once its Load has run, that is, when the given window
+    ''' follows it: the splash turns visible before its Load ends.
+    ''' </summary>
+    Private Shared Function SplashText(ByVal window As String) As String
+        Dim label As Control = WaitFor("Splash").Controls.Find("Label3", True)(0)
+        WaitFor(window)
+        Return label.Text
     End Function
 
     Private Shared Sub Click(ByVal form As Form, Optional ByVal button As String = "Button1")
@@ -76,8 +82,7 @@ Public Class SbsTests
 
     Private Shared Sub CheckLaunch(ByVal count As String, ByVal uses As String, ByVal window As String, ByVal stored As String)
         Launch("x86", count, Sub()
-                                 Assert.Equal(uses, Text(WaitFor("Splash"), "Label3"))
-                                 WaitFor(window)
+                                 Assert.Equal(uses, SplashText(window))
                                  Assert.Equal(stored, Sbt().GetValue("timesrun"))
                              End Sub)
     End Sub
@@ -117,7 +122,7 @@ Public Class SbsTests
         Finally
             If Not sbs.HasExited Then sbs.Kill()
         End Try
-        Launch("IA64", "5", Sub() Assert.Equal("", Text(WaitFor("Splash"), "Label3")))
+        Launch("IA64", "5", Sub() Assert.Equal("", SplashText("Form1")))
     End Sub
 
     ''' <summary>Runs xdotool on the tests' display; returns its exit code, or -1 after 30 seconds.</summary>
